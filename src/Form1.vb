@@ -55,6 +55,7 @@ Public Class Form1
         squareBoxes(0, 0).Text = "X"
         ' (3, 6) is the top-right square, farthest from the poison. A key press on the focused
         ' button then bites one square rather than ending the game.
+        Me.ActiveControl = squareBoxes(3, 6)
         squareBoxes(3, 6).Focus()
     End Sub
 
@@ -76,8 +77,9 @@ Public Class Form1
         If biteColumn = 0 And biteRow = 0 Then
             If MessageBox.Show("The poison square has been eaten.  Play again?", "Game over", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                 Me.Close()
+            Else
+                newGame()
             End If
-            newGame()
         End If
     End Sub
 
